@@ -1,28 +1,6 @@
 Public Class Form3
     Dim drawflag As Boolean
 #Region "データ入力フォーム"
-    Public Const GWL_HINSTANCE = (-6)
-    Private Const WH_CBT = 5
-    Private Const HCBT_ACTIVATE = 5
-    Private Const SWP_NOSIZE = &H1
-    Private Const SWP_NOZORDER = &H4
-    Private Const SWP_NOACTIVATE = &H10
-
-    Private intHookProcHandle As Integer
-
-    Public Declare Function GetWindowLong Lib "user32.dll" Alias "GetWindowLongA" (ByVal hWnd As IntPtr, ByVal nIndex As Integer) As IntPtr
-    Public Declare Function GetCurrentThreadId Lib "kernel32.dll" () As Integer
-
-    Public Declare Function SetWindowsHookEx Lib "user32.dll" Alias "SetWindowsHookExA" (ByVal idHook As Integer, ByVal lpfn As tagCBTProc, ByVal hMod As IntPtr, ByVal dwThreadId As Integer) As Integer
-    Public Declare Function SetWindowPos Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal uFlags As Integer) As Integer
-
-    ''' <summary>
-    ''' Signature of the CBT hook procedure handed to SetWindowsHookEx.
-    ''' </summary>
-    Public Delegate Function tagCBTProc(ByVal nCode As Integer, ByVal wParam As IntPtr, ByVal lParam As Integer) As Integer
-    Public Declare Function UnhookWindowsHookEx Lib "user32.dll" _
-            (ByVal hhk As Integer) As Integer
-
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '深礎杭　データ入力フォームロード
 
@@ -448,38 +426,6 @@ Public Class Form3
 
     End Sub
 
-    ''' <summary>
-    ''' CBT hook callback. On the first HCBT_ACTIVATE it moves the activated window to screen point
-    ''' (400, 610), keeping its size and z-order. It then removes its own hook so later windows are
-    ''' not moved. Returning 0 lets the activation go ahead.
-    ''' </summary>
-    Private Function CBTProc(ByVal nCode As Integer, _
-       ByVal wParam As IntPtr, _
-       ByVal lParam As Integer) As Integer
-
-        ' Errors must not escape a callback that Windows invokes, so they are ignored here.
-        On Error Resume Next
-
-        ' ｼｽﾃﾑﾒｯｾｰｼﾞﾎﾞｯｸｽの位置を設定
-
-        If nCode = HCBT_ACTIVATE Then
-
-            Dim x As Integer, y As Integer
-
-            x = 400
-            y = 610
-
-            SetWindowPos(wParam, Nothing, x, y, 0, 0, _
-               SWP_NOSIZE Or SWP_NOZORDER Or SWP_NOACTIVATE)
-
-            UnhookWindowsHookEx(intHookProcHandle)
-        End If
-
-        CBTProc = 0
-
-        On Error GoTo 0
-        Exit Function
-    End Function
 
 
 End Class

@@ -71,7 +71,7 @@ Partial Public Class Form5
     ''' Fills the lining-section screen from the saved record file. The basic-data check runs first,
     ''' because the file is only read when NEW5 is not 999 or NEW2 is 9999.
     ''' </summary>
-    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' NEW5 = 999 marks an existing design. For a new design the check is skipped and loading
         ' goes straight on.
@@ -366,5 +366,41 @@ LOADED5:
             End Select
         Next I
 
+    End Sub
+
+    Private Sub Button502_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button502.Click
+        'データ再入力
+        Msg = MsgBox("データ再入力", MsgBoxStyle.YesNo, "データ入力")
+        If Msg = MsgBoxResult.No Then
+            FileClose(filenum)
+            Me.Close()
+            Exit Sub
+        End If
+        Call TextBoxCls()
+        NEW5 = 999
+    End Sub
+
+    Private Sub TextBoxCls()
+        TextBox501.Text = ""
+        For I = 1 To 20
+            Controls("TextBox" & I).Text = ""
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 有り (odd RadioButton) or 無し (even) of section S's ring, shown as Form5_Load shows a
+    ''' stored H(S - 1, 2): ring type ComboBox(10 + S) and spacing TextBox(2S) follow 有り.
+    ''' </summary>
+    Private Sub RingButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.Click, RadioButton2.Click, RadioButton3.Click, RadioButton4.Click, RadioButton5.Click, RadioButton6.Click, RadioButton7.Click, RadioButton8.Click, RadioButton9.Click, RadioButton10.Click, RadioButton11.Click, RadioButton12.Click, RadioButton13.Click, RadioButton14.Click, RadioButton15.Click, RadioButton16.Click, RadioButton17.Click, RadioButton18.Click, RadioButton19.Click, RadioButton20.Click
+        Dim K As Integer = Val(Mid(sender.Name, 12))
+        Dim S As Integer = (K + 1) \ 2
+        Dim Have As RadioButton = Controls("RadioButton" & (2 * S - 1))
+        Dim None As RadioButton = Controls("RadioButton" & (2 * S))
+        Have.Checked = (K Mod 2 = 1)
+        None.Checked = Not Have.Checked
+        Have.BackColor = IIf(Have.Checked, Color.Aqua, Color.LightGray)
+        None.BackColor = IIf(None.Checked, Color.Aqua, Color.LightGray)
+        Controls("ComboBox" & (10 + S)).Enabled = Have.Checked
+        Controls("TextBox" & (2 * S)).Enabled = Have.Checked
     End Sub
 End Class

@@ -6,7 +6,7 @@ Partial Public Class Form5
     ''' section properties and writes them back. Any invalid entry stops at its message before
     ''' anything is written.
     ''' </summary>
-    Private Sub Button501_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button501_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button501.Click
         filenum = FreeFile()
         FileOpen(filenum, savefile, OpenMode.Random)
         ' The file is read by record number: D(I) sits at record I + 3, so D(10) is record 13, the

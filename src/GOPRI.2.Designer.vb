@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class GOPRI
     Inherits System.Windows.Forms.Form
 
@@ -690,4 +691,32 @@ Partial Class GOPRI
 
     End Sub
 
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents PrintPreviewControl1 As System.Windows.Forms.PrintPreviewControl
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents PrintDocument2 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox6 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TextBox0001 As System.Windows.Forms.TextBox
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument3 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument4 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument5 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument6 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument7 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument8 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument9 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument10 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument11 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument12 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument13 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument14 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument15 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument16 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDocument17 As System.Drawing.Printing.PrintDocument
 End Class

@@ -388,4 +388,82 @@ Module Module1
         End If
         getServicePack = sDetail
     End Function
+
+    Public Const GWL_HINSTANCE = (-6)
+    Public Const WH_CBT = 5
+    Public Const HCBT_ACTIVATE = 5
+    Public Const SWP_NOSIZE = &H1
+    Public Const SWP_NOZORDER = &H4
+    Public Const SWP_NOACTIVATE = &H10
+
+    Public intHookProcHandle As Integer
+
+    Public Declare Function GetWindowLong Lib "user32.dll" Alias "GetWindowLongA" (ByVal hWnd As IntPtr, ByVal nIndex As Integer) As IntPtr
+    Public Declare Function GetCurrentThreadId Lib "kernel32.dll" () As Integer
+
+    Public Declare Function SetWindowsHookEx Lib "user32.dll" Alias "SetWindowsHookExA" (ByVal idHook As Integer, ByVal lpfn As tagCBTProc, ByVal hMod As IntPtr, ByVal dwThreadId As Integer) As Integer
+    Public Declare Function SetWindowPos Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal uFlags As Integer) As Integer
+
+    ''' <summary>
+    ''' Signature of the CBT hook procedure handed to SetWindowsHookEx.
+    ''' </summary>
+    Public Delegate Function tagCBTProc(ByVal nCode As Integer, ByVal wParam As IntPtr, ByVal lParam As Integer) As Integer
+    Public Declare Function UnhookWindowsHookEx Lib "user32.dll" _
+            (ByVal hhk As Integer) As Integer
+
+    ''' <summary>
+    ''' CBT hook callback. On the first HCBT_ACTIVATE it moves the activated window to screen point
+    ''' (400, 610), keeping its size and z-order. It then removes its own hook so later windows are
+    ''' not moved. Returning 0 lets the activation go ahead.
+    ''' </summary>
+    Public Function CBTProc(ByVal nCode As Integer, _
+       ByVal wParam As IntPtr, _
+       ByVal lParam As Integer) As Integer
+
+        ' Errors must not escape a callback that Windows invokes, so they are ignored here.
+        On Error Resume Next
+
+        ' ｼｽﾃﾑﾒｯｾｰｼﾞﾎﾞｯｸｽの位置を設定
+
+        If nCode = HCBT_ACTIVATE Then
+
+            Dim x As Integer, y As Integer
+
+            x = 400
+            y = 610
+
+            SetWindowPos(wParam, Nothing, x, y, 0, 0, _
+               SWP_NOSIZE Or SWP_NOZORDER Or SWP_NOACTIVATE)
+
+            UnhookWindowsHookEx(intHookProcHandle)
+        End If
+
+        CBTProc = 0
+
+        On Error GoTo 0
+        Exit Function
+    End Function
+    ''' <summary>
+    ''' Name lists shown by the section screens and printed by the report. Each is 1-based, as the
+    ''' codes stored in H are, and equals its screen's combo items exactly.
+    ''' </summary>
+    Public Sub LINERPDATA()
+        Dim Names() As String = {"", "t=2.7㎜", "t=3.2㎜", "t=4.0㎜", "t=4.5㎜", "t=5.3㎜", "t=6.0㎜", "t=7.0㎜"}
+        Names.CopyTo(LINERP, 0)
+    End Sub
+
+    Public Sub HRINGDATA()
+        Dim Names() As String = {"", "H-100*100*6/8", "H-125*125*6.5/9", "H-150*150*7/10", "H-175*175*7.5/11", "H-200*200*8/12"}
+        Names.CopyTo(HRING, 0)
+    End Sub
+
+    Public Sub DBDATA()
+        Dim Names() As String = {"", "D6", "D10", "D13", "D16", "D19", "D22", "D25", "D29", "D32", "D35", "D38", "D41", "D51"}
+        Names.CopyTo(DBAR, 0)
+    End Sub
+
+    Public Sub SOILDATA()
+        Dim Names() As String = {"", "粘性土", "砂質土", "礫質土", "軟岩"}
+        Names.CopyTo(SOIL, 0)
+    End Sub
 End Module
