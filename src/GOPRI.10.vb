@@ -4,7 +4,7 @@ Partial Public Class GOPRI
 
     Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
 
-    Private Sub PrintDocument10_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument10_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument10.PrintPage
         ' PNO is incremented before the header helpers run, so any of them that reads it sees this
         ' page's count.
         PNO = PNO + 1
@@ -18,7 +18,7 @@ Partial Public Class GOPRI
 
         End With
     End Sub
-    Private Sub PrintDocument11_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument11_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument11.PrintPage
         PNO = PNO + 1
         PrintArea(e.Graphics)
         DateTime(e.Graphics)
@@ -30,7 +30,7 @@ Partial Public Class GOPRI
 
         End With
     End Sub
-    Private Sub PrintDocument12_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument12_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument12.PrintPage
         PNO = PNO + 1
         PrintArea(e.Graphics)
         DateTime(e.Graphics)
@@ -41,7 +41,7 @@ Partial Public Class GOPRI
         End With
     End Sub
 
-    Private Sub PrintDocument13_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument13_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument13.PrintPage
         PNO = PNO + 1
         PrintArea(e.Graphics)
         DateTime(e.Graphics)
@@ -275,21 +275,21 @@ Partial Public Class GOPRI
     End Sub
 
 
-    Private Sub PrintDocument14_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument14_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument14.PrintPage
 
     End Sub
 
 
-    Private Sub PrintDocument15_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument15_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument15.PrintPage
 
     End Sub
 
 
-    Private Sub PrintDocument16_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument16_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument16.PrintPage
 
     End Sub
 
-    Private Sub PrintDocument17_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument17_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument17.PrintPage
 
     End Sub
 

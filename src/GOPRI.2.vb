@@ -4,7 +4,7 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class GOPRI
 	Inherits System.Windows.Forms.Form
 	
-	Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+	Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
 		PNO = PNO + 1
 		PrintArea(e.Graphics)
 		DateTime(e.Graphics)

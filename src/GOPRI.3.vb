@@ -6,7 +6,7 @@ Partial Public Class GOPRI
     ''' Prints the section table and schematic diagrams; PNO is advanced before the date,
     ''' page-number and footer routines are called.
     ''' </summary>
-    Private Sub PrintDocument3_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument3_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
         PNO += 1
         PrintArea(e.Graphics)
         DateTime(e.Graphics)

@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 Partial Public Class GOPRI
     Inherits System.Windows.Forms.Form
     Private BPNON%
-    Private Sub PrintDocument4_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument4_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument4.PrintPage
         ' PNO is advanced before the header and footer calls so they print this page's number.
         PNO = PNO + 1
         Call PrintArea(e.Graphics)

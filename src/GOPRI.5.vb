@@ -5,7 +5,7 @@ Partial Public Class GOPRI
     ''' Draws one report page: section properties per unit length for section SECNO, then the
     ''' buckling check. Shared page parts are drawn first, and PNO is bumped before they run.
     ''' </summary>
-    Private Sub PrintDocument5_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument5_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument5.PrintPage
 
         PNO = PNO + 1
         PrintArea(e.Graphics)

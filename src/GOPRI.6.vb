@@ -5,7 +5,7 @@ Partial Public Class GOPRI
     ''' Draws one page of the stress calculation for section SECNO: the axial force N, the bending
     ''' moment M and the critical buckling load Pcr, each followed by its symbol legend.
     ''' </summary>
-    Private Sub PrintDocument6_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument6_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument6.PrintPage
 
         ' Incremented before the helper calls so PageNomber prints this page's number.
         PNO = PNO + 1

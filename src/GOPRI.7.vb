@@ -5,7 +5,7 @@ Imports System.Drawing.Printing
 Partial Public Class GOPRI
     Inherits System.Windows.Forms.Form
 
-    Private Sub PrintDocument7_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument7_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument7.PrintPage
 
         Dim Size As SizeF
 

@@ -8,7 +8,7 @@ Partial Public Class GOPRI
 	''' Prints the stress page for section SECNO. e.HasMorePages is left False, so the document ends
 	''' after this page. PNO advances each time this handler runs.
 	''' </summary>
-	Private Sub PrintDocument8_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+	Private Sub PrintDocument8_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument8.PrintPage
         Dim g As Graphics
         Dim dx As Single
         PNO += 1

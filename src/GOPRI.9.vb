@@ -6,7 +6,7 @@ Partial Public Class GOPRI
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub PrintDocument9_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument9_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument9.PrintPage
         ' PNO is advanced before the page decorations are drawn, so those calls run with this
         ' page's number already in it.
         PNO = PNO + 1

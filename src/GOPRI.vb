@@ -25,7 +25,7 @@ Partial Public Class GOPRI
 
 	Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 		
         ' HasMorePages is never set, so each print job produces this single page.
         PNO = 1
