@@ -76,7 +76,7 @@ Module Calc
     Public Function SoilWeight(ByVal Z As Double) As Double
         Dim Top As Double = 0
         For K As Integer = 0 To D(9) - 1
-            Dim Bottom As Double = IIf(K = D(9) - 1, Math.Max(Z, HS(K)), HS(K))
+            Dim Bottom As Double = If(K = D(9) - 1, Math.Max(Z, HS(K)), HS(K))
             If Z > Top Then SoilWeight += DT(K, 2) * (Math.Min(Z, Bottom) - Top)
             Top = HS(K)
         Next
@@ -95,7 +95,7 @@ Module Calc
     ''' Unused cells are 0.
     ''' </summary>
     Public Sub KEISAN()
-        Dim E As Double = IIf(D(0) = 1, D(20), D(24))
+        Dim E As Double = If(D(0) = 1, D(20), D(24))
         Dim Rr As Double = D(3) * 500
         For I = 0 To 9
             For I1 = 0 To 19
@@ -105,7 +105,7 @@ Module Calc
             SN(I) = 0
         Next
         For I = 0 To D(10) - 1
-            H(I, 12) = IIf(D(2) = 1, Math.Min(H(I, 0), 15), H(I, 0))
+            H(I, 12) = If(D(2) = 1, Math.Min(H(I, 0), 15), H(I, 0))
             SN(I) = LayerOf(H(I, 0))
             SL(I, 17) = SoilWeight(H(I, 12))
             SL(I, 0) = DT(SN(I) - 1, 3) * (SL(I, 17) + D(5) + D(6))
@@ -179,14 +179,14 @@ Module Calc
         For K As Integer = 0 To D(9) - 1
             L11 += DT(K, 0)
         Next
-        HS(10) = IIf(D(2) = 1 And Lb > 15, LayerOf(15), 0)
+        HS(10) = If(D(2) = 1 And Lb > 15, LayerOf(15), 0)
         For K As Integer = 0 To 10
             For I1 = 0 To 2
                 DOATU(K, I1) = 0
             Next
             If K < SN(10) Then
-                DOATU(K, 0) = Sigmav(IIf(K = 0, 0, HS(K - 1)))
-                DOATU(K, 2) = Sigmav(IIf(K = SN(10) - 1, Lb, HS(K)))
+                DOATU(K, 0) = Sigmav(If(K = 0, 0, HS(K - 1)))
+                DOATU(K, 2) = Sigmav(If(K = SN(10) - 1, Lb, HS(K)))
                 If K = HS(10) - 1 Then DOATU(K, 1) = Sigmav(15)
             End If
         Next

@@ -495,14 +495,14 @@ Partial Public Class Form6
     Private Sub OptionButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.Click, RadioButton2.Click, RadioButton3.Click, RadioButton4.Click, RadioButton5.Click, RadioButton6.Click, RadioButton7.Click, RadioButton8.Click, RadioButton9.Click, RadioButton10.Click, RadioButton11.Click, RadioButton12.Click, RadioButton13.Click, RadioButton14.Click, RadioButton15.Click, RadioButton16.Click, RadioButton17.Click, RadioButton18.Click, RadioButton19.Click, RadioButton20.Click, RadioButton21.Click, RadioButton22.Click, RadioButton23.Click, RadioButton24.Click, RadioButton25.Click, RadioButton26.Click, RadioButton27.Click, RadioButton28.Click, RadioButton29.Click, RadioButton30.Click, RadioButton31.Click, RadioButton32.Click, RadioButton33.Click, RadioButton34.Click, RadioButton35.Click, RadioButton36.Click, RadioButton37.Click, RadioButton38.Click, RadioButton39.Click, RadioButton40.Click
         Dim K As Integer = Val(Mid(sender.Name, 12))
         Dim Ring As Boolean = K > 20
-        Dim S As Integer = (K - IIf(Ring, 20, 0) + 1) \ 2
-        Dim First As Integer = IIf(Ring, 20, 0) + 2 * S - 1
+        Dim S As Integer = (K - If(Ring, 20, 0) + 1) \ 2
+        Dim First As Integer = If(Ring, 20, 0) + 2 * S - 1
         Dim Have As RadioButton = Controls("RadioButton" & First)
         Dim None As RadioButton = Controls("RadioButton" & (First + 1))
         Have.Checked = (K Mod 2 = 1)
         None.Checked = Not Have.Checked
-        Have.BackColor = IIf(Have.Checked, Color.Aqua, Color.LightGray)
-        None.BackColor = IIf(None.Checked, Color.Aqua, Color.LightGray)
+        Have.BackColor = If(Have.Checked, Color.Aqua, Color.LightGray)
+        None.BackColor = If(None.Checked, Color.Aqua, Color.LightGray)
         If Ring Then
             Controls("ComboBox" & (10 + S)).Enabled = Have.Checked
             Controls("TextBox" & (50 + S)).Enabled = Have.Checked

@@ -96,7 +96,7 @@ Public Class Form4
                 DT(I - 1, 3) = 0.5
             End If
             Box(I, 5).Text = Format(DT(I - 1, 3), "0.000")
-            HS(I - 1) = IIf(I = 1, 0, HS(I - 2)) + DT(I - 1, 0)
+            HS(I - 1) = If(I = 1, 0, HS(I - 2)) + DT(I - 1, 0)
         Next
 
         Dim hnd As IntPtr = GetWindowLong(Me.Handle, GWL_HINSTANCE)

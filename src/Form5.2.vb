@@ -398,8 +398,8 @@ LOADED5:
         Dim None As RadioButton = Controls("RadioButton" & (2 * S))
         Have.Checked = (K Mod 2 = 1)
         None.Checked = Not Have.Checked
-        Have.BackColor = IIf(Have.Checked, Color.Aqua, Color.LightGray)
-        None.BackColor = IIf(None.Checked, Color.Aqua, Color.LightGray)
+        Have.BackColor = If(Have.Checked, Color.Aqua, Color.LightGray)
+        None.BackColor = If(None.Checked, Color.Aqua, Color.LightGray)
         Controls("ComboBox" & (10 + S)).Enabled = Have.Checked
         Controls("TextBox" & (2 * S)).Enabled = Have.Checked
     End Sub

@@ -34,10 +34,10 @@ Partial Public Class GOPRI
             PR(J) = Format(R(J - 3), "###,##0.000")
             If J >= 240 And J <= 439 Then
                 I1 = (J - 240) Mod 20
-                PR(J) = Format(R(J - 3), IIf(I1 = 5 Or I1 = 8 Or I1 = 9 Or I1 = 11, "##0.0", "##0.000"))
+                PR(J) = Format(R(J - 3), If(I1 = 5 Or I1 = 8 Or I1 = 9 Or I1 = 11, "##0.0", "##0.000"))
             ElseIf J >= 760 And J <= 959 Then
                 I1 = (J - 760) Mod 20
-                PR(J) = Format(R(J - 3), IIf(I1 <= 11, "0.00000e+00", "0.000"))
+                PR(J) = Format(R(J - 3), If(I1 <= 11, "0.00000e+00", "0.000"))
             End If
         Next
         GRAPPATH1 = System.IO.Path.Combine(Application.StartupPath, "Resources", "GRAPH1.png")
@@ -52,7 +52,7 @@ Partial Public Class GOPRI
         Dim List As New ArrayList({1, 2, 3})
         Dim Secs As New ArrayList({0, 0, 0})
         For SECNO = 1 To D(10)
-            For Each K As Integer In New Integer() {4, 5, 6, 7, IIf(D(0) = 1, 8, 9)}
+            For Each K As Integer In New Integer() {4, 5, 6, 7, If(D(0) = 1, 8, 9)}
                 If K = 7 And H(SECNO - 1, 2) <> 1 Then Continue For
                 List.Add(K)
                 Secs.Add(SECNO)
@@ -63,7 +63,7 @@ Partial Public Class GOPRI
         For J = 1 To PageMax
             PageDoc(J) = Docs(List(J - 1))
             PageSec(J) = Secs(J - 1)
-            ListBox1.Items.Add(Format(J, "00") & " " & IIf(PageSec(J) > 0, "第" & PageSec(J) & "断面 ", "") & Name(List(J - 1)))
+            ListBox1.Items.Add(Format(J, "00") & " " & If(PageSec(J) > 0, "第" & PageSec(J) & "断面 ", "") & Name(List(J - 1)))
         Next
         NumericUpDown1.Maximum = PageMax
         For Each Combo As ComboBox In New ComboBox() {ComboBoxA1, ComboBoxA2, ComboBoxB1, ComboBoxB2, ComboBoxC}
@@ -139,7 +139,7 @@ Partial Public Class GOPRI
         Dim Left As Single = XXTOP + X
         If Corner.Contains("右") Then Left = XXTOP + XXWIDTH - X - Size.Width
         If Corner.Contains("中央") Then Left = XXTOP + (XXWIDTH - Size.Width) / 2
-        Dim Top As Single = IIf(Corner.Contains("下"), YYTOP + YYHEIGHT - Y - Size.Height, YYTOP + Y)
+        Dim Top As Single = If(Corner.Contains("下"), YYTOP + YYHEIGHT - Y - Size.Height, YYTOP + Y)
         g.DrawString(Text, Font, Brushes.Black, Left, Top)
         If Under Then g.DrawLine(Pens.Black, Left, Top + Size.Height, Left + Size.Width, Top + Size.Height)
         If Box Then g.DrawRectangle(Pens.Black, Left - 2, Top - 2, Size.Width + 4, Size.Height + 4)
