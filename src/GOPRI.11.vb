@@ -40,12 +40,12 @@ Partial Public Class GOPRI
                 PR(J) = Format(R(J - 3), If(I1 <= 11, "0.00000e+00", "0.000"))
             End If
         Next
-        GRAPPATH1 = System.IO.Path.Combine(Application.StartupPath, "Resources", "GRAPH1.png")
-        GRAPPATH2 = System.IO.Path.Combine(Application.StartupPath, "Resources", "GRAPH2.png")
-        GRAPPATH3 = System.IO.Path.Combine(Application.StartupPath, "Resources", "GRAPH3.png")
-        GRAPPATH4 = System.IO.Path.Combine(Application.StartupPath, "Resources", "GRAPH4.png")
-        GRAPPATH5 = System.IO.Path.Combine(Application.StartupPath, "Resources", "GRAPH5.png")
-        GRAPPATH6 = System.IO.Path.Combine(Application.StartupPath, "Resources", "GRAPH6.png")
+        GRAPPATH1 = System.IO.Path.Combine(APPATH, "Resources", "GRAPH1.png")
+        GRAPPATH2 = System.IO.Path.Combine(APPATH, "Resources", "GRAPH2.png")
+        GRAPPATH3 = System.IO.Path.Combine(APPATH, "Resources", "GRAPH3.png")
+        GRAPPATH4 = System.IO.Path.Combine(APPATH, "Resources", "GRAPH4.png")
+        GRAPPATH5 = System.IO.Path.Combine(APPATH, "Resources", "GRAPH5.png")
+        GRAPPATH6 = System.IO.Path.Combine(APPATH, "Resources", "GRAPH6.png")
 
         Dim Name() As String = {"", "設計条件", "地層", "断面", "土圧", "断面性能・座屈", "N・M", "配分比率", "応力度", "応力度"}
         Dim Docs() As PrintDocument = {Nothing, PrintDocument1, PrintDocument2, PrintDocument3, PrintDocument4, PrintDocument5, PrintDocument6, PrintDocument7, PrintDocument8, PrintDocument9}
@@ -83,10 +83,12 @@ Partial Public Class GOPRI
         FONTB = FontDialogB.Font
         FONTC = FontDialogC.Font
         With PageDoc(PageNo).DefaultPageSettings
+            Dim Paper As New Size(.PaperSize.Width, .PaperSize.Height)
+            If .Landscape Then Paper = New Size(Paper.Height, Paper.Width)
             XXTOP = .Margins.Left - 20
             YYTOP = .Margins.Top - 20
-            XXWIDTH = .Bounds.Width - .Margins.Left - .Margins.Right + 40
-            YYHEIGHT = .Bounds.Height - .Margins.Top - .Margins.Bottom + 40
+            XXWIDTH = Paper.Width - .Margins.Left - .Margins.Right + 40
+            YYHEIGHT = Paper.Height - .Margins.Top - .Margins.Bottom + 40
         End With
         PrintPreviewControl1.Document = PageDoc(PageNo)
         PrintPreviewControl1.InvalidatePreview()
@@ -173,10 +175,10 @@ Partial Public Class GOPRI
         PrintDialog1.Document = PageDoc(PageNo)
         If PrintDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim Shown As Integer = PageNo
-        For J = 1 To PageMax
-            PageNo = J
-            PageDoc(J).PrinterSettings = PrintDialog1.PrinterSettings
-            PageDoc(J).Print()
+        For P As Integer = 1 To PageMax
+            PageNo = P
+            PageDoc(P).PrinterSettings = PrintDialog1.PrinterSettings
+            PageDoc(P).Print()
         Next
         PageNo = Shown
     End Sub
@@ -199,8 +201,8 @@ Partial Public Class GOPRI
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         PageSetupDialog1.Document = PageDoc(PageNo)
         If PageSetupDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
-        For J = 1 To PageMax
-            PageDoc(J).DefaultPageSettings = PageDoc(PageNo).DefaultPageSettings
+        For P As Integer = 1 To PageMax
+            PageDoc(P).DefaultPageSettings = PageDoc(PageNo).DefaultPageSettings
         Next
         PageSet()
     End Sub

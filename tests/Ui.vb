@@ -46,6 +46,7 @@ Public Module Ui
     ''' </summary>
     Public Sub NewFile(ByVal Lining As Integer, Optional ByVal Pressure As Integer = 1, Optional ByVal Distribution As Integer = 2)
         savefile = IO.Path.GetTempFileName()
+        APPATH = IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location)
         Using F1 As New Form1
             Answer(DialogResult.Cancel)
             Raise(F1, "MenuItem2_Click")
