@@ -1807,6 +1807,14 @@ Error_00000007:
 
     End Sub
 
+    ''' <summary>
+    ''' Mono sets a form's menu after its Load; a Load that closed the form (the licence check) leaves
+    ''' no window to set it on, so the menu goes with the window.
+    ''' </summary>
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Me.Menu = Nothing
+    End Sub
+
     Private Sub Label105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label105.Click
 
     End Sub
