@@ -10,6 +10,31 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub SaveAsOpenAndSaveKeepTheFile()
+        NewFile(3)
+        Dim Named As String = IO.Path.Combine(IO.Path.GetTempPath(), "TEST" & Environment.TickCount & ".LIR")
+        Using F1 As New Form1
+            Answer(Named)
+            Raise(F1, "MenuItem7_Click")
+            Assert.Equal(9999999, NEWF)
+            Answer(DialogResult.Cancel)
+            Raise(F1, "MenuItem2_Click")
+            Assert.Equal(0.0, Rec(3))
+            Answer(Named)
+            Raise(F1, "MenuItem4_Click")
+            Assert.Equal({3.0, 3976}, {Rec(3), Rec(50)})
+            Assert.Equal(9999, NEW2)
+            Put(6, 2.5)
+            Answer(DialogResult.OK)
+            Raise(F1, "MenuItem6_Click")
+        End Using
+        Dim Saved As String = savefile
+        savefile = Named
+        Assert.Equal({3.0, 2.5}, {Rec(3), Rec(6)})
+        savefile = Saved
+    End Sub
+
+    <Fact>
     Public Sub TrialNoticeShowsTheTrialAndArmsTheExpiryCheck()
         MFO9 = False
         UserID = "U-123"

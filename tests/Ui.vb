@@ -8,15 +8,16 @@ Imports System.Reflection
 ''' </summary>
 Public Module Ui
 
-    Public Replies As New Queue(Of DialogResult)
+    Public Replies As New Queue(Of Object)
     Public Said As New List(Of String)
     Private WithEvents Ticker As Timer
 
     ''' <summary>
-    ''' The replies to the next modal boxes, in order; OK once they run out.
+    ''' The replies to the next modal boxes, in order, OK once they run out: a DialogResult, or
+    ''' the name to give a file dialog.
     ''' </summary>
-    Public Sub Answer(ParamArray R() As DialogResult)
-        Replies = New Queue(Of DialogResult)(R)
+    Public Sub Answer(ParamArray R() As Object)
+        Replies = New Queue(Of Object)(R)
         Said.Clear()
         If Ticker Is Nothing Then
             Ticker = New Timer With {.Interval = 30}
@@ -29,10 +30,21 @@ Public Module Ui
             If F.Modal AndAlso F.Visible AndAlso F.DialogResult = DialogResult.None Then
                 Dim Text As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Said.Add(If(Text Is Nothing, F.Text, CStr(Text.GetValue(F))))
-                F.DialogResult = If(Replies.Count > 0, Replies.Dequeue(), DialogResult.OK)
+                Dim Reply As Object = If(Replies.Count > 0, Replies.Dequeue(), DialogResult.OK)
+                If TypeOf Reply Is String Then
+                    Dim Name As Control = All(F).First(Function(C) TypeOf C Is ComboBox AndAlso CType(C, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)
+                    Name.Text = Reply
+                    CType(F.AcceptButton, Button).PerformClick()
+                Else
+                    F.DialogResult = Reply
+                End If
             End If
         Next
     End Sub
+
+    Private Function All(ByVal Parent As Control) As IEnumerable(Of Control)
+        Return Parent.Controls.Cast(Of Control).SelectMany(Function(C) All(C).Concat({C}))
+    End Function
 
     ''' <summary>
     ''' Calls a handler of a form that is not a control's (a menu item's) as its event would.
