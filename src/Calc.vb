@@ -122,7 +122,7 @@ Module Calc
                 MN(I, 0) = AIZ(I, 12) * SL(I, 3)
                 MN(I, 1) = AIZ(I, 14) * SL(I, 4)
                 If H(I, 6) = 1 Then
-                    BarStress(MN(I, 0) * 1000, MN(I, 1) * 1000, 1000, H(I, 5), H(I, 5) - H(I, 8), H(I, 11), D(20) / D(24))
+                    BarStress(I, MN(I, 0) * 1000, MN(I, 1) * 1000, 1000, H(I, 5), H(I, 5) - H(I, 8), H(I, 11), D(20) / D(24))
                 Else
                     SL(I, 11) = MN(I, 0) / (AIZ(I, 3) / 1000)
                     SL(I, 12) = MN(I, 1) / (AIZ(I, 5) / 1000)
@@ -140,30 +140,30 @@ Module Calc
     End Sub
 
     ''' <summary>
-    ''' SL(I, 13) = σc and SL(I, 14) = σs (tension positive) of a B × Hh rectangle with one bar
-    ''' layer As at depth Dd under axial compression N and moment M, by the allowable-stress
-    ''' method with modular ratio Nn: the whole transformed section while it stays in
-    ''' compression, else the cracked section whose neutral axis X solves
+    ''' SL(K, 13) = σc and SL(K, 14) = σs (tension positive) of section K: a B × Hh rectangle with
+    ''' one bar layer As at depth Dd under axial compression N and moment M, by the
+    ''' allowable-stress method with modular ratio Nn: the whole transformed section while it stays
+    ''' in compression, else the cracked section whose neutral axis X solves
     ''' B/6·X³ + B/2·(Es - Dd)·X² + Nn·As·Es·X - Nn·As·Es·Dd = 0, Es = M/N + Dd - Hh/2.
     ''' </summary>
-    Private Sub BarStress(ByVal N As Double, ByVal M As Double, ByVal B As Double, ByVal Hh As Double, ByVal Dd As Double, ByVal As_ As Double, ByVal Nn As Double)
+    Private Sub BarStress(ByVal K As Integer, ByVal N As Double, ByVal M As Double, ByVal B As Double, ByVal Hh As Double, ByVal Dd As Double, ByVal As_ As Double, ByVal Nn As Double)
         Dim Ae As Double = B * Hh + Nn * As_
         Dim Yg As Double = (B * Hh ^ 2 / 2 + Nn * As_ * Dd) / Ae
         Dim Ie As Double = B * Hh ^ 3 / 12 + B * Hh * (Hh / 2 - Yg) ^ 2 + Nn * As_ * (Dd - Yg) ^ 2
         Dim Mg As Double = M + N * (Yg - Hh / 2)
         If N / Ae - Mg * (Hh - Yg) / Ie >= 0 Then
-            SL(I, 13) = N / Ae + Mg * Yg / Ie
-            SL(I, 14) = Nn * (Mg * (Dd - Yg) / Ie - N / Ae)
+            SL(K, 13) = N / Ae + Mg * Yg / Ie
+            SL(K, 14) = Nn * (Mg * (Dd - Yg) / Ie - N / Ae)
             Exit Sub
         End If
         Dim Es As Double = M / N + Dd - Hh / 2
         Dim Lo As Double = 0, Hi As Double = Hh, X As Double
-        For K As Integer = 1 To 100
+        For Halving As Integer = 1 To 100
             X = (Lo + Hi) / 2
             If B / 6 * X ^ 3 + B / 2 * (Es - Dd) * X ^ 2 + Nn * As_ * Es * X - Nn * As_ * Es * Dd > 0 Then Hi = X Else Lo = X
         Next
-        SL(I, 13) = N / (B * X / 2 - Nn * As_ * (Dd - X) / X)
-        SL(I, 14) = Nn * SL(I, 13) * (Dd - X) / X
+        SL(K, 13) = N / (B * X / 2 - Nn * As_ * (Dd - X) / X)
+        SL(K, 14) = Nn * SL(K, 13) * (Dd - X) / X
     End Sub
 
     ''' <summary>

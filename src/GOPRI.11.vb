@@ -215,15 +215,12 @@ Partial Public Class GOPRI
         GroupBoxA.Enabled = CheckBoxA.Checked
         GroupBoxB.Enabled = CheckBoxB.Checked
         GroupBoxC.Enabled = CheckBoxC.Checked
-        For Each Box As NumericUpDown In New NumericUpDown() {NumericUpDownAX, NumericUpDownAY}
-            Box.Enabled = CheckBoxAS.Checked
-        Next
-        For Each Box As NumericUpDown In New NumericUpDown() {NumericUpDownBX, NumericUpDownBY}
-            Box.Enabled = CheckBoxBS.Checked
-        Next
-        For Each Box As NumericUpDown In New NumericUpDown() {NumericUpDownCX, NumericUpDownCY}
-            Box.Enabled = CheckBoxCS.Checked
-        Next
+        NumericUpDownAX.Enabled = CheckBoxAS.Checked
+        NumericUpDownAY.Enabled = CheckBoxAS.Checked
+        NumericUpDownBX.Enabled = CheckBoxBS.Checked
+        NumericUpDownBY.Enabled = CheckBoxBS.Checked
+        NumericUpDownCX.Enabled = CheckBoxCS.Checked
+        NumericUpDownCY.Enabled = CheckBoxCS.Checked
         If PageMax > 0 Then PageSet()
     End Sub
 
