@@ -14,12 +14,12 @@ Public Class Form16
         Me.Label1 = New System.Windows.Forms.Label
         Me.Button1 = New System.Windows.Forms.Button
         Me.Label1.Location = New System.Drawing.Point(16, 16)
-        Me.Label1.Size = New System.Drawing.Size(320, 80)
-        Me.Button1.Location = New System.Drawing.Point(136, 104)
+        Me.Label1.Size = New System.Drawing.Size(320, 120)
+        Me.Button1.Location = New System.Drawing.Point(136, 144)
         Me.Button1.Size = New System.Drawing.Size(88, 23)
         Me.Button1.Text = "OK"
         Me.AcceptButton = Me.Button1
-        Me.ClientSize = New System.Drawing.Size(352, 140)
+        Me.ClientSize = New System.Drawing.Size(352, 180)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.Button1})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

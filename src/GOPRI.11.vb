@@ -178,6 +178,7 @@ Partial Public Class GOPRI
         For P As Integer = 1 To PageMax
             PageNo = P
             PageDoc(P).PrinterSettings = PrintDialog1.PrinterSettings
+            PageDoc(P).PrintController = New StandardPrintController
             PageDoc(P).Print()
         Next
         PageNo = Shown
@@ -192,7 +193,9 @@ Partial Public Class GOPRI
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         PrintDialog1.Document = PageDoc(PageNo)
-        If PrintDialog1.ShowDialog() = DialogResult.OK Then PageDoc(PageNo).Print()
+        If PrintDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        PageDoc(PageNo).PrintController = New StandardPrintController
+        PageDoc(PageNo).Print()
     End Sub
 
     ''' <summary>

@@ -44,8 +44,9 @@ Public Class CalcTests
 
     <Fact>
     Public Sub MortarGridAndFileHoldTheHandWorkedResults()
+        Const R As Double = 1500
         NewFile(2, 1)
-        Shape(2.5)
+        Shape(3.0)
         Layers({30, "粘性土", 18, 0, 0}).Dispose()
         MortarSections().Dispose()
         Using F As New Form10
@@ -69,12 +70,14 @@ Public Class CalcTests
             M = N * 0.01 * R / (1 - Ph / 1000 / Pcr)
             Dim SigmaH As Double = (3965 / 1.5 * Ratio / A) * N / (3965 / 1500) + (16200000 / 1.5 * Ratio / I) * M / (216000 / 1500)
             Assert.Equal(Text(SigmaH), Cell(F, 2, 8))
-            Assert.True(CDbl(Cell(F, 2, 6)) > 0)
+            ' the bars' section stays in compression: σc and σs by the transformed section
+            Assert.Equal({"0.750", "-10.184"}, {Cell(F, 2, 6), Cell(F, 2, 7)})
             Assert.Equal({"7.0", "180.0", "200.0"}, {F.TextBox81.Text, F.TextBox82.Text, F.TextBox83.Text})
             F.Button1001.PerformClick()
         End Using
         Assert.Equal(0.5 * (18 * 10 + 10), Rec(470))
-        Assert.True(Rec(980) > 0 And Rec(483) > 0)
+        Assert.True(Rec(980) > 0)
+        Assert.Equal({0.74987, -10.1843}, {Math.Round(Rec(483), 5), Math.Round(Rec(484), 4)})
     End Sub
 
     <Fact>
@@ -142,19 +145,34 @@ Public Class CalcTests
         Assert.Equal({10.0 + 20 + 2.5 * 20, 0}, {DOATU(1, 2), DOATU(2, 0)})
     End Sub
 
+    ''' <summary>
+    ''' Shotcrete, active pressure, D = 5.0 m: a section at 3 m, 100 mm, D10 cover 40 at 250 mm
+    ''' cracks, so σc and σs come from the cracked section.
+    ''' </summary>
     <Fact>
-    Public Sub BarsInACrackedSectionBalanceTheForces()
-        ThreeLayers()
-        D(0) = 2 : D(2) = 2 : D(3) = 2 : D(5) = 10 : D(6) = 0 : D(10) = 1 : D(20) = 200000 : D(24) = 6800
-        H(0, 0) = 5 : H(0, 2) = 0 : H(0, 5) = 200 : H(0, 6) = 1 : H(0, 8) = 50 : H(0, 11) = 1000
-        AIZ(0, 10) = 200 ^ 3 * 1000 / 12 : AIZ(0, 12) = 0.01 : AIZ(0, 14) = 1
-        KEISAN()
-        Dim N As Double = MN(0, 0) * 1000, M As Double = MN(0, 1) * 1000
-        Dim Sc As Double = SL(0, 13), Ss As Double = SL(0, 14), Ratio As Double = 200000 / 6800.0
-        Assert.True(Ss > 0)
-        Dim X As Double = 150 * Ratio * Sc / (Ratio * Sc + Ss)
-        Assert.Equal(N, Sc * 1000 * X / 2 - 1000 * Ss, 3)
-        Assert.Equal(M + N * 50, Sc * 1000 * X / 2 * (150 - X / 3), 0)
+    Public Sub CrackedBarSectionHoldsTheHandWorkedStresses()
+        NewFile(3, 2)
+        Shape(5.0, 10, 5)
+        Layers({4, "砂質土", 17, 20, 0}, {20, "砂質土", 19, 30, 0}).Dispose()
+        Dim S As New Form6
+        S.Show()
+        S.TextBox601.Text = "1"
+        S.TextBox1.Text = "3"
+        S.TextBox2.Text = "100"
+        S.RadioButton1.PerformClick()
+        S.ComboBox1.Text = "D10"
+        S.TextBox3.Text = "40"
+        S.TextBox4.Text = "250"
+        S.TextBox5.Text = "4"
+        S.RadioButton22.PerformClick()
+        Answer(DialogResult.Yes)
+        S.Button601.PerformClick()
+        S.Dispose()
+        Using F As New Form10
+            F.Show()
+            F.Button1003.PerformClick()
+            Assert.Equal({"3.360", "17.237"}, {Cell(F, 1, 6), Cell(F, 1, 7)})
+        End Using
     End Sub
 
 End Class

@@ -3,13 +3,13 @@
 ''' </summary>
 Public Module Entry
 
-    Public Sub Shape(ByVal Diameter As Double, Optional ByVal Q As Double = 10)
+    Public Sub Shape(ByVal Diameter As Double, Optional ByVal Q As Double = 10, Optional ByVal W As Double = 0)
         Using F As New Form3
             F.Show()
             F.TextBox301.Text = Diameter
             F.TextBox302.Text = "12"
             F.TextBox303.Text = Q
-            F.TextBox304.Text = "0"
+            F.TextBox304.Text = W
             F.TextBox305.Text = "100"
             F.TextBox306.Text = "100.5"
             F.TextBox9.Text = "200"

@@ -50,7 +50,7 @@ Public Class MainFormTests
         Using F As New Form17
             F.Show()
             Assert.Contains("深礎の土留め構造の設計", F.Label1.Text)
-            Assert.Contains("No Service Pack Installed", F.Label1.Text)
+            Assert.Contains(Environment.OSVersion.ToString(), F.Label1.Text)
         End Using
     End Sub
 

@@ -109,17 +109,30 @@ Public Class ReportTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' 印刷 and プレビューページの印刷 after the pages were shown: each page printed goes to the
+    ''' printer, not to the preview.
+    ''' </summary>
     <Fact>
-    Public Sub PrintSendsEveryPageToThePrinter()
+    Public Sub PrintSendsShownPagesToThePrinter()
         Using G As GOPRI = LinerReport()
-            Application.DoEvents()
             Dim Printed As New List(Of Integer)
             For Each Doc As PrintDocument In {G.PrintDocument1, G.PrintDocument2, G.PrintDocument3, G.PrintDocument4, G.PrintDocument5, G.PrintDocument6, G.PrintDocument7, G.PrintDocument8}
-                AddHandler Doc.EndPrint, Sub() Printed.Add(PNO)
+                AddHandler Doc.EndPrint, Sub(S, E) If Not CType(S, PrintDocument).PrintController.IsPreview Then Printed.Add(PNO)
+            Next
+            For P As Integer = 12 To 1 Step -1
+                G.NumericUpDown1.Value = P
+                Application.DoEvents()
             Next
             Answer(DialogResult.OK)
             G.Button1.PerformClick()
             Assert.Equal(Enumerable.Range(1, 12), Printed)
+            G.NumericUpDown1.Value = 5
+            Application.DoEvents()
+            Printed.Clear()
+            Answer(DialogResult.OK)
+            G.Button4.PerformClick()
+            Assert.Equal({5}, Printed)
         End Using
     End Sub
 

@@ -27,7 +27,8 @@ Public Module Ui
 
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
         For Each F As Form In Application.OpenForms.Cast(Of Form).ToArray()
-            If F.Modal AndAlso F.Visible AndAlso F.DialogResult = DialogResult.None Then
+            ' a box shown again (Mono's print dialog) still holds its last answer
+            If F.Modal AndAlso F.Visible Then
                 Dim Text As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Said.Add(If(Text Is Nothing, F.Text, CStr(Text.GetValue(F))))
                 Dim Reply As Object = If(Replies.Count > 0, Replies.Dequeue(), DialogResult.OK)
