@@ -1325,7 +1325,7 @@ Error_00000007:
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
 
         OpenFileDialog1.Filter = "ファイル (*.LIR)|*.LIR"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         If OpenFileDialog1.FileName <> "" Then
 
@@ -1487,6 +1487,7 @@ Error_00000007:
                 MsgBox(DAT1, MsgBoxStyle.OkOnly, "エラー関数")
 
                 MsgBox("ファイルのオープンに失敗しました。" & vbCrLf & "データの種類違いかデータ数の不足です。", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
+                Exit Sub
             Finally
                 FileClose(filenum)
             End Try
@@ -1572,6 +1573,7 @@ Error_00000007:
         Folder = CurDir()
     End Sub
     Private Sub FileS()
+        If filename = "" Then FileA() : Exit Sub
         Msg = MsgBox("上書き保存しますか" & vbCrLf & filename, 33, "上書き保存の確認")
         If Msg = 2 Then
             Exit Sub

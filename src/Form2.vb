@@ -48,7 +48,11 @@ Public Class Form2
 
 
     Private Sub Button201_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button201.Click
-
+        ' Each group must be chosen; re-entry clears them all.
+        If Not (RadioButton1.Checked Or RadioButton2.Checked Or RadioButton3.Checked) Or Not (RadioButton4.Checked Or RadioButton5.Checked) Or Not (RadioButton6.Checked Or RadioButton7.Checked) Then
+            MsgBox("土留構造・設計土圧・地中分布を選択してください", MsgBoxStyle.OkOnly, "データ入力ミス")
+            Exit Sub
+        End If
         For i = 0 To 2
             D(i) = 0
         Next i
@@ -62,8 +66,6 @@ Public Class Form2
         ElseIf RadioButton2.Checked = True Then
             D(0) = 2
         Else
-            ' If nothing is checked, for example after re-entry clears the buttons, this saves 3,
-            ' and the later groups save 2.
             D(0) = 3
         End If
         '設計土圧の選択

@@ -81,6 +81,14 @@ Public Class Form3
     End Sub
     Private Sub Button301_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button301.Click
         'データ確認
+        ' Every box that is read below must hold a number; the disabled ones are not read.
+        For Each T As TextBox In {TextBox301, TextBox302, TextBox303, TextBox304, TextBox305, TextBox306, TextBox9, TextBox3, TextBox1, TextBox14, TextBox2, TextBox15}
+            If T.Enabled And Not IsNumeric(T.Text) Then
+                MsgBox("数値を入力してください", MsgBoxStyle.OkOnly, "データ入力ミス")
+                T.Focus()
+                Exit Sub
+            End If
+        Next
         filenum = FreeFile()                                          'ファイル読込割り当て
         FileOpen(filenum, savefile, OpenMode.Random)
         '形状・荷重・材料データ
@@ -98,8 +106,7 @@ Public Class Form3
         D(27) = 0.0
         D(28) = 0.0
         D(29) = 0.0
-        ' CDbl throws on empty or non-numeric text. The separator written by Format on load is
-        ' accepted, e.g. "1,234.500" gives 1234.5.
+        ' The separator written by Format on load is accepted, e.g. "1,234.500" gives 1234.5.
         D(3) = CDbl(TextBox301.Text)
         D(4) = CDbl(TextBox302.Text)
         D(5) = CDbl(TextBox303.Text)
@@ -307,11 +314,9 @@ Public Class Form3
         hThreadID = GetCurrentThreadId()
         ' WH_CBT hook limited to this thread, so the next window activated here, which is the
         ' confirmation box, passes through CBTProc. hInst is this form's module instance handle.
-        intHookProcHandle = SetWindowsHookEx(WH_CBT, AddressOf CBTProc, hInst, hThreadID)
+        intHookProcHandle = SetWindowsHookEx(WH_CBT, HookProc, hInst, hThreadID)
         ' ｼｽﾃﾑﾒｯｾｰｼﾞﾎﾞｯｸｽの表示
-        If intHookProcHandle Then
-            Msg = MsgBox("入力終了ＯＫ", MsgBoxStyle.YesNo)
-        End If
+        Msg = MsgBox("入力終了ＯＫ", MsgBoxStyle.YesNo)
         If Msg = MsgBoxResult.No Then
             FileClose(filenum)
             Call TextBoxCls()

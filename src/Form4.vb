@@ -100,10 +100,8 @@ Public Class Form4
         Next
 
         Dim hnd As IntPtr = GetWindowLong(Me.Handle, GWL_HINSTANCE)
-        intHookProcHandle = SetWindowsHookEx(WH_CBT, AddressOf CBTProc, hnd, GetCurrentThreadId())
-        If intHookProcHandle Then
-            Msg = MsgBox("入力終了ＯＫ", MsgBoxStyle.YesNo)
-        End If
+        intHookProcHandle = SetWindowsHookEx(WH_CBT, HookProc, hnd, GetCurrentThreadId())
+        Msg = MsgBox("入力終了ＯＫ", MsgBoxStyle.YesNo)
         If Msg = MsgBoxResult.No Then
             Exit Sub
         End If

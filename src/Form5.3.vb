@@ -74,6 +74,10 @@ Partial Public Class Form5
             Msg = MsgBox("断面数は0以上です", vbExclamation, "断面数の入力ミス")
             Exit Sub
         End If
+        If D(10) > 10 Then
+            Msg = MsgBox("断面数は10以下です", vbExclamation, "断面数の入力ミス")
+            Exit Sub
+        End If
         ' I3 is the last section index and I5 is the section count; the validation loops use the
         ' count, the calculation loops use the index.
         I3 = D(10) - 1
@@ -548,6 +552,12 @@ Partial Public Class Form5
                     Next
             End Select
         Next
+        For I = 0 To I3
+            If H(I, 2) = 1 And H(I, 3) = 0 Then
+                Msg = MsgBox("第" & I + 1 & "断面の補強リングを選んで下さい", , "補強リング入力ミス")
+                Exit Sub
+            End If
+        Next
         Dim hnd As IntPtr
         Dim tid As Integer
         ' -6 is the Win32 GWL_HINSTANCE index, so hnd is this window's instance handle passed to
@@ -558,13 +568,9 @@ Partial Public Class Form5
         ' 5 is WH_CBT. The hook is installed on the current thread before the message box, so
         ' CBTProc receives the message box's window events.
         intHookProcHandle = SetWindowsHookEx _
-        (5, AddressOf CBTProc, hnd, tid)
+        (5, HookProc, hnd, tid)
 
-        ' The confirmation is shown only when the hook handle is nonzero. Otherwise Msg keeps the
-        ' value it held before this point.
-        If intHookProcHandle Then
-            Msg = MsgBox("入力終了ＯＫ", vbYesNo)
-        End If
+        Msg = MsgBox("入力終了ＯＫ", vbYesNo)
         If Msg = vbNo Then
             TextBoxCls()
             FileClose(filenum)

@@ -49,6 +49,10 @@ Partial Public Class Form6
             Msg = MsgBox("断面数は0以上です", vbOKOnly, "断面数の入力ミス")
             Exit Sub
         End If
+        If (D(10) > 10) Then
+            Msg = MsgBox("断面数は10以下です", vbOKOnly, "断面数の入力ミス")
+            Exit Sub
+        End If
         I3 = D(10) - 1
         I5 = D(10)
         For I = 1 To I5
@@ -879,6 +883,15 @@ Partial Public Class Form6
                     Next
             End Select
         Next I
+        For I = 0 To I3
+            If (H(I, 6) = 1 And H(I, 7) = 0) Then
+                Msg = MsgBox("第" & I + 1 & "断面の鉄筋を選んで下さい", vbOKOnly, "鉄筋入力ミス")
+                Exit Sub
+            ElseIf (H(I, 2) = 1 And H(I, 3) = 0) Then
+                Msg = MsgBox("第" & I + 1 & "断面の補強リングを選んで下さい", vbOKOnly, "補強リング入力ミス")
+                Exit Sub
+            End If
+        Next I
         '
         'テキストボックス入力終了ＯＫ確認
         '
@@ -888,12 +901,8 @@ Partial Public Class Form6
         ' box created right after it is routed through CBTProc.
         wHndl = GetWindowLong(Me.Handle, -6)
         wThread = GetCurrentThreadId()
-        intHookProcHandle = SetWindowsHookEx(5, AddressOf CBTProc, wHndl, wThread)
-        ' If the hook cannot be installed, the box is not shown and Msg keeps whatever value it
-        ' already had.
-        If intHookProcHandle Then
-            Msg = MsgBox("入力終了ＯＫ", vbYesNo)
-        End If
+        intHookProcHandle = SetWindowsHookEx(5, HookProc, wHndl, wThread)
+        Msg = MsgBox("入力終了ＯＫ", vbYesNo)
         ' No discards this entry. The text boxes are cleared, nothing is written, and NEW6 is not
         ' set.
         If (Msg = vbNo) Then
@@ -968,8 +977,7 @@ Partial Public Class Form6
                 H(I, 11) = 0
             Else
                 ' H(I,7) is the 1-based bar code from the lookup at 754, so DB(1..13) are the bar
-                ' records 671..683. If the combo text matched nothing, H(I,7) is still 0 and DB(0)
-                ' is used.
+                ' records 671..683.
                 J = H(I, 7)  '鉄筋マスタレコード番号を変数に格納
                 If (H(I, 9) = 0) Then
                     ' With spacing 0, the cell steel is the bar area times the bar count. Example:
@@ -1004,7 +1012,7 @@ Partial Public Class Form6
             Else
                 J = H(I, 1) - 1 '区間コードより区間番号を得る
                 ' Ring codes are stored 1-based by the lookup at 758, so subtracting 1 gives SX
-                ' rows 0..4. An unmatched ring name leaves the code at 0.
+                ' rows 0..4.
                 J1 = H(I, 3) - 1 '補強リングコードよりリング材質定数を得る
                 AIZ(I, 6) = SX(J1, 0) 'Isr(mm4)
                 AIZ(I, 7) = SX(J1, 1) 'Y(sr)mm)

@@ -97,7 +97,7 @@ Partial Public Class GOPRI
                 J6 = 110
                 ' J6 starts at 110 and steps by 10 per layer, matching the PR block layout used in
                 ' the other branch.
-                For I = 0 To J2
+                For I = 0 To J2 - 1
                     J9 = DT(I, 1)
                     .DrawString("第" & CStr(I + 1) & "層", FONTAP, Brushes.Black, 228, J5, stringFormat01)
                     .DrawString(PR(J6), FONTAP, Brushes.Black, 344, J5, stringFormat02)
@@ -145,7 +145,7 @@ Partial Public Class GOPRI
                 ' thickness, +2 unit weight, +3 the coefficient column, +4 friction angle and +5
                 ' cohesion.
                 J6 = 110
-                For I = 0 To J2
+                For I = 0 To J2 - 1
                     J9 = DT(I, 1)
                     .DrawString("第" & CStr(I + 1) & "層", FONTAP, Brushes.Black, 132, J5, stringFormat01)
                     .DrawString(PR(J6), FONTAP, Brushes.Black, 248, J5, stringFormat02)
@@ -270,7 +270,7 @@ Partial Public Class GOPRI
                 .DrawString("第" & CStr(I + 1) & "層", FONTAP, Brushes.Black, VIEWX(4), (VIEWY(I) + VIEWY(I + 1)) / 2 - 8, stringFormat02)
 
             Next I
-            .DrawString("図－1.1.2　地層図", FONTAP, Brushes.Black, 420, VIEWY(4) + 28, stringFormat01)
+            .DrawString("図－1.1.2　地層図", FONTAP, Brushes.Black, 420, VIEWY(I1) + 28, stringFormat01)
         End With
     End Sub
 

@@ -159,7 +159,7 @@ Partial Public Class GOPRI
                             Else
                                 .DrawString("P" + CStr(I5 + 1) + "-1 =" + DAT1, FONTAP, Brushes.Black, LINEX(0) - 1, VIEWY(I5) + 2)
                             End If
-                            .DrawString("P" + CStr(I5 + 1) + "-15 =" + DAT3, FONTAP, Brushes.Black, VIEWX(7) + 5, LINEY(1) - 16)
+                            .DrawString("P" + CStr(I5 + 1) + "-15 =" + DAT2, FONTAP, Brushes.Black, VIEWX(7) + 5, LINEY(1) - 16)
                         Else
                             If I5 = I4 Then
                                 LINEY(2) = VIEWY(13)

@@ -197,7 +197,7 @@ Partial Public Class GOPRI
             DAT4 = "＝ " & PR(J13 + 1) & " kN/m   < Ｐh ＝ " & PR(J13) & " kN/m     ---- NG"
             LINE4 = .MeasureString(DAT1, FONTAP).Width
             LINE5 = .MeasureString(DAT2, FONTAP).Width
-            LINE6 = .MeasureString(" ＝ " & PR(J13) & " kN/m  ", FONTAP).Width
+            LINE6 = .MeasureString(" ＝ " & PR(J13 + 1) & " kN/m  ", FONTAP).Width
             LINE7 = .MeasureString(" ＝ " & PR(J13 + 1) & " kN/m   < Ｐh ＝ " & PR(J13) & " kN/m  ", FONTAP).Width
 
             Y5 = Y5 + 84

@@ -205,7 +205,7 @@ Partial Public Class GOPRI
 
             .DrawString("ここに、", FONTAP, System.Drawing.Brushes.Black, TABSET(5) - 16, Y5)
             .DrawString("Ｍ", FONTAP, System.Drawing.Brushes.Black, TABSET(5) + 55, Y5, stringFormat02)
-            .DrawString("：曲げモーメント　(N・mm/m)", FONTAP, System.Drawing.Brushes.Black, TABSET(5) + 58, Y5)
+            .DrawString("：曲げモーメント　(N・mm/mm)", FONTAP, System.Drawing.Brushes.Black, TABSET(5) + 58, Y5)
             .DrawString("ｑ", FONTAP, System.Drawing.Brushes.Black, TABSET(5) + 55, Y5 + 20, stringFormat02)
             .DrawString("：等分布土圧(=Ph)（N/mm  ）", FONTAP, System.Drawing.Brushes.Black, TABSET(5) + 58, Y5 + 20)
             stringSize = .MeasureString("：等分布土圧(=Ph)（N/mm  ）", FONTAP)

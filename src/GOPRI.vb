@@ -43,9 +43,10 @@ Partial Public Class GOPRI
         FONTB = FontDialogB.Font
         FONTC = FontDialogC.Font
 
-        FONTAP = New System.Drawing.Font("MS UI Gothic", 11, System.Drawing.FontStyle.Regular)
-        FONTSP = New System.Drawing.Font("MS UI Gothic", 14, System.Drawing.FontStyle.Regular)
-        FONTMP = New System.Drawing.Font("MS UI Gothic", 9, System.Drawing.FontStyle.Regular)
+        ' Made once; a new set on each page would leave the old fonts' handles open.
+        If FONTAP Is Nothing Then FONTAP = New System.Drawing.Font("MS UI Gothic", 11, System.Drawing.FontStyle.Regular)
+        If FONTSP Is Nothing Then FONTSP = New System.Drawing.Font("MS UI Gothic", 14, System.Drawing.FontStyle.Regular)
+        If FONTMP Is Nothing Then FONTMP = New System.Drawing.Font("MS UI Gothic", 9, System.Drawing.FontStyle.Regular)
 
         '******************************************************************************
 

@@ -397,6 +397,8 @@ Module Module1
     Public Const SWP_NOACTIVATE = &H10
 
     Public intHookProcHandle As Integer
+    ' The hook's delegate is held here, so the collector leaves it while native code holds it.
+    Public HookProc As tagCBTProc = AddressOf CBTProc
 
     Public Declare Function GetWindowLong Lib "user32.dll" Alias "GetWindowLongA" (ByVal hWnd As IntPtr, ByVal nIndex As Integer) As IntPtr
     Public Declare Function GetCurrentThreadId Lib "kernel32.dll" () As Integer

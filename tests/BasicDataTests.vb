@@ -22,7 +22,11 @@ Public Class BasicDataTests
             Answer(DialogResult.Yes)
             F.Button202.PerformClick()
             Assert.False(F.RadioButton2.Checked)
+            Answer()
+            F.Button201.PerformClick()
+            Assert.Equal({"土留構造・設計土圧・地中分布を選択してください"}, Said)
         End Using
+        Assert.Equal({2.0, 2.0, 2.0}, {Rec(3), Rec(4), Rec(5)})
         Assert.Equal(999, NEW2)
     End Sub
 
@@ -73,7 +77,7 @@ Public Class BasicDataTests
     End Sub
 
     <Fact>
-    Public Sub Form3RefusesDiameterZero()
+    Public Sub Form3RefusesDiameterZeroAndAnEmptyBox()
         Using F As Form3 = Form3For(1, "0")
             F.CheckedListBox1.SelectedIndex = 0
             F.TextBox3.Text = "160"
@@ -81,6 +85,11 @@ Public Class BasicDataTests
             F.Button301.PerformClick()
         End Using
         Assert.Equal({"直径が0以下は計算できません"}, Said)
+        Using F As Form3 = Form3For(1, "")
+            Answer()
+            F.Button301.PerformClick()
+        End Using
+        Assert.Equal({"数値を入力してください"}, Said)
         Assert.Equal(0.0, Rec(6))
     End Sub
 

@@ -48,7 +48,7 @@ Public Module Entry
     ''' Liner-plate sections: 5 m with t=3.2㎜ and no ring; 12 m with t=4.5㎜ and an H-125 ring
     ''' at 1.0 m.
     ''' </summary>
-    Public Function LinerSections(Optional ByVal Depth1 As String = "5") As Form5
+    Public Function LinerSections(Optional ByVal Depth1 As String = "5", Optional ByVal Ring As String = "H-125*125*6.5/9") As Form5
         Dim F As New Form5
         F.Show()
         F.TextBox501.Text = "2"
@@ -58,7 +58,7 @@ Public Module Entry
         F.TextBox3.Text = "12"
         F.ComboBox2.Text = "t=4.5㎜"
         F.RadioButton3.PerformClick()
-        F.ComboBox12.Text = "H-125*125*6.5/9"
+        F.ComboBox12.Text = Ring
         F.TextBox4.Text = "1.0"
         Answer(DialogResult.Yes)
         F.Button501.PerformClick()
@@ -69,7 +69,7 @@ Public Module Entry
     ''' Mortar sections: 4 m, 150 mm, no bars, no ring; 10 m, 200 mm, D13 with cover 50 at
     ''' 200 mm (5 bars), an H-150 ring at 1.5 m.
     ''' </summary>
-    Public Function MortarSections(Optional ByVal Thickness1 As String = "150") As Form6
+    Public Function MortarSections(Optional ByVal Thickness1 As String = "150", Optional ByVal Bar As String = "D13", Optional ByVal Ring As String = "H-150*150*7/10") As Form6
         Dim F As New Form6
         F.Show()
         F.TextBox601.Text = "2"
@@ -80,12 +80,12 @@ Public Module Entry
         F.TextBox6.Text = "10"
         F.TextBox7.Text = "200"
         F.RadioButton3.PerformClick()
-        F.ComboBox2.Text = "D13"
+        F.ComboBox2.Text = Bar
         F.TextBox8.Text = "50"
         F.TextBox9.Text = "200"
         F.TextBox10.Text = "5"
         F.RadioButton23.PerformClick()
-        F.ComboBox12.Text = "H-150*150*7/10"
+        F.ComboBox12.Text = Ring
         F.TextBox52.Text = "1.5"
         Answer(DialogResult.Yes)
         F.Button601.PerformClick()

@@ -27,6 +27,16 @@ Public Class MainFormTests
             Put(6, 2.5)
             Answer(DialogResult.OK)
             Raise(F1, "MenuItem6_Click")
+            Put(6, 3.5)
+            Answer(DialogResult.Cancel)
+            Raise(F1, "MenuItem4_Click")
+            Assert.Equal(3.5, Rec(6))
+            ' 上書き保存 with no file name yet saves as 名前を付けて保存 does
+            filename = ""
+            Answer(Named & "2")
+            Raise(F1, "MenuItem6_Click")
+            Assert.Equal(Named & "2", filename)
+            Assert.True(IO.File.Exists(filename))
         End Using
         Dim Saved As String = savefile
         savefile = Named

@@ -6,8 +6,8 @@ Public Class ReportTests
     ''' <summary>
     ''' A calculated liner-plate file: 2 sections, the second with a ring.
     ''' </summary>
-    Private Shared Function LinerReport() As GOPRI
-        NewFile(1, 2, 1)
+    Private Shared Function LinerReport(Optional ByVal Pressure As Integer = 2) As GOPRI
+        NewFile(1, Pressure, 1)
         Shape(2.5)
         Layers({2, "粘性土", 16, 0, 20}, {30, "砂質土", 18, 30, 0}).Dispose()
         LinerSections().Dispose()
@@ -84,6 +84,23 @@ Public Class ReportTests
             Dim Marked As Bitmap = Render(G)
             Assert.Equal({True, True, True}, {Inked(Marked, TopRight), Inked(Marked, BottomRight), Inked(Marked, Bottom)})
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' The layer page for each pressure: a row a layer inside the table, and the diagram's caption
+    ''' under its bottom boundary.
+    ''' </summary>
+    <Fact>
+    Public Sub LayerPageHoldsARowALayerAndCaptionsTheDiagram()
+        For Each Pressure As Integer In {1, 2}
+            Using G As GOPRI = LinerReport(Pressure)
+                G.PrintPreviewControl1.Document = G.PrintDocument13
+                Dim Page As Bitmap = Render(G)
+                ' just under the two-layer table's last rule
+                Assert.False(Inked(Page, If(Pressure = 1, New Rectangle(200, 211, 420, 24), New Rectangle(104, 202, 616, 16))))
+                Assert.True(Inked(Page, New Rectangle(380, VIEWY(D(9)) + 30, 80, 14)))
+            End Using
+        Next
     End Sub
 
     <Fact>

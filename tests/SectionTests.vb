@@ -28,6 +28,21 @@ Public Class SectionTests
     End Sub
 
     <Fact>
+    Public Sub Form5RefusesElevenSectionsAndARingNotChosen()
+        NewFile(1)
+        Using F As New Form5
+            F.Show()
+            F.TextBox501.Text = "11"
+            Answer()
+            F.Button501.PerformClick()
+        End Using
+        Assert.Equal({"断面数は10以下です"}, Said)
+        LinerSections(Ring:="").Dispose()
+        Assert.Equal({"第2断面の補強リングを選んで下さい"}, Said)
+        Assert.Equal(0.0, Rec(13))
+    End Sub
+
+    <Fact>
     Public Sub RingButtonsChooseOneAndEnableTheRing()
         NewFile(1)
         Using F As New Form5
@@ -62,6 +77,23 @@ Public Class SectionTests
         NewFile(2)
         MortarSections("").Dispose()
         Assert.Equal("第1断面の部材厚は数値を入力してください", Said(0))
+        Assert.Equal(0.0, Rec(13))
+    End Sub
+
+    <Fact>
+    Public Sub Form6RefusesElevenSectionsAndABarOrRingNotChosen()
+        NewFile(2)
+        Using F As New Form6
+            F.Show()
+            F.TextBox601.Text = "11"
+            Answer()
+            F.Button601.PerformClick()
+        End Using
+        Assert.Equal({"断面数は10以下です"}, Said)
+        MortarSections(Bar:="").Dispose()
+        Assert.Equal({"第2断面の鉄筋を選んで下さい"}, Said)
+        MortarSections(Ring:="").Dispose()
+        Assert.Equal({"第2断面の補強リングを選んで下さい"}, Said)
         Assert.Equal(0.0, Rec(13))
     End Sub
 
