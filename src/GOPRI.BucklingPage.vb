@@ -9,9 +9,9 @@ Partial Public Class GOPRI
 
         PNO = PNO + 1
         PrintArea(e.Graphics)
-        DateTime(e.Graphics)
-        PageNomber(e.Graphics)
-        PageFootor(e.Graphics)
+        PageDate(e.Graphics)
+        PageNumber(e.Graphics)
+        PageFooter(e.Graphics)
 
         With e.Graphics
 

@@ -12,9 +12,9 @@ Partial Public Class GOPRI
         '*******  ページ  *******
         PNO = PNO + 1
         PrintArea(e.Graphics)                'Print枠
-        DateTime(e.Graphics)                 '作成日時
-        PageNomber(e.Graphics)               'ページ表示
-        PageFootor(e.Graphics)               'ページフッダ
+        PageDate(e.Graphics)                 '作成日時
+        PageNumber(e.Graphics)               'ページ表示
+        PageFooter(e.Graphics)               'ページフッダ
 
         With e.Graphics
 

@@ -7,9 +7,9 @@ Partial Public Class GOPRI
         ' PNO is advanced before the header and footer calls so they print this page's number.
         PNO = PNO + 1
         Call PrintArea(e.Graphics)
-        Call DateTime(e.Graphics)
-        Call PageNomber(e.Graphics)
-        Call PageFootor(e.Graphics)
+        Call PageDate(e.Graphics)
+        Call PageNumber(e.Graphics)
+        Call PageFooter(e.Graphics)
 
         With e.Graphics
             TABSET(0) = 100

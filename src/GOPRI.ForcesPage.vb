@@ -7,12 +7,12 @@ Partial Public Class GOPRI
     ''' </summary>
     Private Sub PrintDocument6_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument6.PrintPage
 
-        ' Incremented before the helper calls so PageNomber prints this page's number.
+        ' Incremented before the helper calls so PageNumber prints this page's number.
         PNO = PNO + 1
         Call PrintArea(e.Graphics)
-        Call DateTime(e.Graphics)
-        Call PageNomber(e.Graphics)
-        Call PageFootor(e.Graphics)
+        Call PageDate(e.Graphics)
+        Call PageNumber(e.Graphics)
+        Call PageFooter(e.Graphics)
 
         With e.Graphics
 

@@ -13,9 +13,9 @@ Partial Public Class GOPRI
         Dim dx As Single
         PNO += 1
         Call PrintArea(e.Graphics)
-        Call DateTime(e.Graphics)
-        Call PageNomber(e.Graphics)
-        Call PageFootor(e.Graphics)
+        Call PageDate(e.Graphics)
+        Call PageNumber(e.Graphics)
+        Call PageFooter(e.Graphics)
 
         g = e.Graphics
 

@@ -113,21 +113,21 @@ Partial Public Class GOPRI
     ''' <summary>
     ''' Group A: the date of DateTimePickerA in the format ComboBoxA1 at corner ComboBoxA2.
     ''' </summary>
-    Private Sub DateTime(ByVal g As Graphics)
+    Private Sub PageDate(ByVal g As Graphics)
         If CheckBoxA.Checked Then Stamp(g, Format(DateTimePickerA.Value, ComboBoxA1.Text), FONTA, ComboBoxA2.Text, CheckBoxAS.Checked, NumericUpDownAX.Value, NumericUpDownAY.Value, CheckBoxAU.Checked, CheckBoxAB.Checked)
     End Sub
 
     ''' <summary>
     ''' Group B: "No.  XX" with this page's number PNO.
     ''' </summary>
-    Private Sub PageNomber(ByVal g As Graphics)
+    Private Sub PageNumber(ByVal g As Graphics)
         If CheckBoxB.Checked Then Stamp(g, Replace(ComboBoxB1.Text, "XX", PNO), FONTB, ComboBoxB2.Text, CheckBoxBS.Checked, NumericUpDownBX.Value, NumericUpDownBY.Value, CheckBoxBU.Checked, CheckBoxBB.Checked)
     End Sub
 
     ''' <summary>
     ''' Group C: the footer TextBoxC at the bottom, 右端, 中央 or 左端.
     ''' </summary>
-    Private Sub PageFootor(ByVal g As Graphics)
+    Private Sub PageFooter(ByVal g As Graphics)
         If CheckBoxC.Checked Then Stamp(g, TextBoxC.Text, FONTC, "下" & ComboBoxC.Text, CheckBoxCS.Checked, NumericUpDownCX.Value, NumericUpDownCY.Value, CheckBoxCU.Checked, CheckBoxCB.Checked)
     End Sub
 

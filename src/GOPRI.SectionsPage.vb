@@ -9,9 +9,9 @@ Partial Public Class GOPRI
     Private Sub PrintDocument3_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
         PNO += 1
         PrintArea(e.Graphics)
-        DateTime(e.Graphics)
-        PageNomber(e.Graphics)
-        PageFootor(e.Graphics)
+        PageDate(e.Graphics)
+        PageNumber(e.Graphics)
+        PageFooter(e.Graphics)
         With e.Graphics
             TABSET(0) = 100
             TABSET(1) = 116

@@ -9,9 +9,9 @@ Partial Public Class GOPRI
         ' page's count.
         PNO = PNO + 1
         PrintArea(e.Graphics)
-        DateTime(e.Graphics)
-        PageNomber(e.Graphics)
-        PageFootor(e.Graphics)
+        PageDate(e.Graphics)
+        PageNumber(e.Graphics)
+        PageFooter(e.Graphics)
 
 
         With e.Graphics
@@ -21,9 +21,9 @@ Partial Public Class GOPRI
     Private Sub PrintDocument11_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument11.PrintPage
         PNO = PNO + 1
         PrintArea(e.Graphics)
-        DateTime(e.Graphics)
-        PageNomber(e.Graphics)
-        PageFootor(e.Graphics)
+        PageDate(e.Graphics)
+        PageNumber(e.Graphics)
+        PageFooter(e.Graphics)
 
 
         With e.Graphics
@@ -33,9 +33,9 @@ Partial Public Class GOPRI
     Private Sub PrintDocument12_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument12.PrintPage
         PNO = PNO + 1
         PrintArea(e.Graphics)
-        DateTime(e.Graphics)
-        PageNomber(e.Graphics)
-        PageFootor(e.Graphics)
+        PageDate(e.Graphics)
+        PageNumber(e.Graphics)
+        PageFooter(e.Graphics)
         With e.Graphics
 
         End With
@@ -44,9 +44,9 @@ Partial Public Class GOPRI
     Private Sub PrintDocument13_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument13.PrintPage
         PNO = PNO + 1
         PrintArea(e.Graphics)
-        DateTime(e.Graphics)
-        PageNomber(e.Graphics)
-        PageFootor(e.Graphics)
+        PageDate(e.Graphics)
+        PageNumber(e.Graphics)
+        PageFooter(e.Graphics)
 
         With e.Graphics
             ' These are tab stops 16 units apart. Only TABSET(2) is used on this page.
@@ -300,9 +300,9 @@ Partial Public Class GOPRI
     Private Sub PrintDocument19_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument19.PrintPage
         PNO = PNO + 1
         PrintArea(e.Graphics)
-        DateTime(e.Graphics)
-        PageNomber(e.Graphics)
-        PageFootor(e.Graphics)
+        PageDate(e.Graphics)
+        PageNumber(e.Graphics)
+        PageFooter(e.Graphics)
         With e.Graphics
 
 

@@ -70,10 +70,10 @@ Partial Public Class GOPRI
         With e.Graphics
 
             Call PrintArea(e.Graphics) 'プリンタブル領域
-            Call DateTime(e.Graphics) '日付
+            Call PageDate(e.Graphics) '日付
 
-            Call PageNomber(e.Graphics) 'ページNo
-            Call PageFootor(e.Graphics)
+            Call PageNumber(e.Graphics) 'ページNo
+            Call PageFooter(e.Graphics)
 
             ' Str puts a leading space before a positive number. The position is fixed, not
             ' derived from the margins.
