@@ -309,12 +309,7 @@ Public Class Form3
         End If
 
         '   ｼｽﾃﾑﾒｯｾｰｼﾞﾎﾞｯｸｽの表示位置の指定
-        Dim hInst As IntPtr, hThreadID As Integer
-        hInst = GetWindowLong(Me.Handle, GWL_HINSTANCE)
-        hThreadID = GetCurrentThreadId()
-        ' WH_CBT hook limited to this thread, so the next window activated here, which is the
-        ' confirmation box, passes through CBTProc. hInst is this form's module instance handle.
-        intHookProcHandle = SetWindowsHookEx(WH_CBT, HookProc, hInst, hThreadID)
+        intHookProcHandle = SetWindowsHookEx(WH_CBT, HookProc, GetWindowLong(Me.Handle, GWL_HINSTANCE), GetCurrentThreadId())
         ' ｼｽﾃﾑﾒｯｾｰｼﾞﾎﾞｯｸｽの表示
         Msg = MsgBox("入力終了ＯＫ", MsgBoxStyle.YesNo)
         If Msg = MsgBoxResult.No Then

@@ -99,8 +99,7 @@ Public Class Form4
             HS(I - 1) = If(I = 1, 0, HS(I - 2)) + DT(I - 1, 0)
         Next
 
-        Dim hnd As IntPtr = GetWindowLong(Me.Handle, GWL_HINSTANCE)
-        intHookProcHandle = SetWindowsHookEx(WH_CBT, HookProc, hnd, GetCurrentThreadId())
+        intHookProcHandle = SetWindowsHookEx(WH_CBT, HookProc, GetWindowLong(Me.Handle, GWL_HINSTANCE), GetCurrentThreadId())
         Msg = MsgBox("入力終了ＯＫ", MsgBoxStyle.YesNo)
         If Msg = MsgBoxResult.No Then
             Exit Sub

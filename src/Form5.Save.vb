@@ -558,17 +558,7 @@ Partial Public Class Form5
                 Exit Sub
             End If
         Next
-        Dim hnd As IntPtr
-        Dim tid As Integer
-        ' -6 is the Win32 GWL_HINSTANCE index, so hnd is this window's instance handle passed to
-        ' the hook.
-        hnd = GetWindowLong(Me.Handle, -6)
-        tid = GetCurrentThreadId()
-
-        ' 5 is WH_CBT. The hook is installed on the current thread before the message box, so
-        ' CBTProc receives the message box's window events.
-        intHookProcHandle = SetWindowsHookEx _
-        (5, HookProc, hnd, tid)
+        intHookProcHandle = SetWindowsHookEx(WH_CBT, HookProc, GetWindowLong(Me.Handle, GWL_HINSTANCE), GetCurrentThreadId())
 
         Msg = MsgBox("入力終了ＯＫ", vbYesNo)
         If Msg = vbNo Then

@@ -895,13 +895,7 @@ Partial Public Class Form6
         '
         'テキストボックス入力終了ＯＫ確認
         '
-        Dim wHndl As IntPtr
-        Dim wThread As Integer
-        ' -6 is GWL_HINSTANCE. The hook is WH_CBT (5), bound to this thread only, so the message
-        ' box created right after it is routed through CBTProc.
-        wHndl = GetWindowLong(Me.Handle, -6)
-        wThread = GetCurrentThreadId()
-        intHookProcHandle = SetWindowsHookEx(5, HookProc, wHndl, wThread)
+        intHookProcHandle = SetWindowsHookEx(WH_CBT, HookProc, GetWindowLong(Me.Handle, GWL_HINSTANCE), GetCurrentThreadId())
         Msg = MsgBox("入力終了ＯＫ", vbYesNo)
         ' No discards this entry. The text boxes are cleared, nothing is written, and NEW6 is not
         ' set.

@@ -429,21 +429,13 @@ Module Module1
 
         If nCode = HCBT_ACTIVATE Then
 
-            Dim x As Integer, y As Integer
-
-            x = 400
-            y = 610
-
-            SetWindowPos(wParam, Nothing, x, y, 0, 0, _
+            SetWindowPos(wParam, Nothing, 400, 610, 0, 0, _
                SWP_NOSIZE Or SWP_NOZORDER Or SWP_NOACTIVATE)
 
             UnhookWindowsHookEx(intHookProcHandle)
         End If
 
         CBTProc = 0
-
-        On Error GoTo 0
-        Exit Function
     End Function
     ''' <summary>
     ''' Name lists shown by the section screens and printed by the report. Each is 1-based, as the
