@@ -1069,8 +1069,8 @@ Error_00000007:
     Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button101.Click
 
         If NEWF = 999 Then
-            Msg = MsgBox("保存ファイルの作成・指定が未入力です", 48, "保存ファイル作成・指定")
-            If Msg = 1 Then
+            Msg = MsgBox("保存ファイルの作成・指定が未入力です", MsgBoxStyle.Exclamation, "保存ファイル作成・指定")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
@@ -1083,15 +1083,15 @@ Error_00000007:
     Private Sub Button102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button102.Click
 
         If NEWF = 999 Then
-            Msg = MsgBox("保存ファイルの作成・指定が未入力です", 48, "保存ファイル作成・指定")
-            If Msg = 1 Then
+            Msg = MsgBox("保存ファイルの作成・指定が未入力です", MsgBoxStyle.Exclamation, "保存ファイル作成・指定")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
 
         If NEW2 = 999 Then
-            Msg = MsgBox("基本データが未入力です", 48, "データ入力不足")
-            If Msg = 1 Then
+            Msg = MsgBox("基本データが未入力です", MsgBoxStyle.Exclamation, "データ入力不足")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
@@ -1104,15 +1104,15 @@ Error_00000007:
     Private Sub Button103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button103.Click
 
         If NEWF = 999 Then
-            Msg = MsgBox("保存ファイルの作成・指定が未入力です", 48, "保存ファイル作成・指定")
-            If Msg = 1 Then
+            Msg = MsgBox("保存ファイルの作成・指定が未入力です", MsgBoxStyle.Exclamation, "保存ファイル作成・指定")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
 
         If NEW2 = 999 Then
-            Msg = MsgBox("基本データが未入力です", 48, "データ入力不足")
-            If Msg = 1 Then
+            Msg = MsgBox("基本データが未入力です", MsgBoxStyle.Exclamation, "データ入力不足")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
@@ -1125,15 +1125,15 @@ Error_00000007:
     Private Sub Button104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button104.Click
 
         If NEWF = 999 Then
-            Msg = MsgBox("保存ファイルの作成・指定が未入力です", 48, "保存ファイル作成・指定")
-            If Msg = 1 Then
+            Msg = MsgBox("保存ファイルの作成・指定が未入力です", MsgBoxStyle.Exclamation, "保存ファイル作成・指定")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
 
         If NEW2 = 999 Then
-            Msg = MsgBox("基本データが未入力です", 48, "データ入力不足")
-            If Msg = 1 Then
+            Msg = MsgBox("基本データが未入力です", MsgBoxStyle.Exclamation, "データ入力不足")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
@@ -1153,15 +1153,15 @@ Error_00000007:
     End Sub
     Private Sub Button105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button105.Click
         If NEWF = 999 Then
-            Msg = MsgBox("保存ファイルの作成・指定が未入力です", 48, "保存ファイル作成・指定")
-            If Msg = 1 Then
+            Msg = MsgBox("保存ファイルの作成・指定が未入力です", MsgBoxStyle.Exclamation, "保存ファイル作成・指定")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
 
         If NEW2 = 999 Then
-            Msg = MsgBox("基本データが未入力です", 48, "データ入力不足")
-            If Msg = 1 Then
+            Msg = MsgBox("基本データが未入力です", MsgBoxStyle.Exclamation, "データ入力不足")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
@@ -1179,23 +1179,23 @@ Error_00000007:
     Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button107.Click
 
         If NEWF = 999 Then
-            Msg = MsgBox("保存ファイルの作成・指定が未入力です", 48, "保存ファイル作成・指定")
-            If Msg = 1 Then
+            Msg = MsgBox("保存ファイルの作成・指定が未入力です", MsgBoxStyle.Exclamation, "保存ファイル作成・指定")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
 
         If NEW2 = 999 Then
-            Msg = MsgBox("基本データが未入力です", 48, "データ入力不足")
-            If Msg = 1 Then
+            Msg = MsgBox("基本データが未入力です", MsgBoxStyle.Exclamation, "データ入力不足")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
 
 
         If D(0) = 0 Then
-            Msg = MsgBox("基本データが未入力です", 48, "データ入力不足")
-            If Msg = 1 Then
+            Msg = MsgBox("基本データが未入力です", MsgBoxStyle.Exclamation, "データ入力不足")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         ElseIf D(0) = 1 Then
@@ -1215,8 +1215,8 @@ Error_00000007:
     Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button108.Click
 
         If NEWF = 999 Then
-            Msg = MsgBox("印刷データがありません", 48, "印刷データのファイルを指定")
-            If Msg = 1 Then
+            Msg = MsgBox("印刷データがありません", MsgBoxStyle.Exclamation, "印刷データのファイルを指定")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
@@ -1543,8 +1543,8 @@ Error_00000007:
     End Sub
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
         If NEWF = 999 Then
-            Msg = MsgBox("印刷データがありません", 48, "印刷データのファイルを指定")
-            If Msg = 1 Then
+            Msg = MsgBox("印刷データがありません", MsgBoxStyle.Exclamation, "印刷データのファイルを指定")
+            If Msg = MsgBoxResult.Ok Then
                 Exit Sub
             End If
         End If
@@ -1557,10 +1557,10 @@ Error_00000007:
         If NEWF = 999 Then
             End
         End If
-        Msg = MsgBox("終了時上書き保存しますか" & vbCrLf & filename, 35, "終了時ファイル保存の確認")
-        If Msg = 6 Then
+        Msg = MsgBox("終了時上書き保存しますか" & vbCrLf & filename, MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, "終了時ファイル保存の確認")
+        If Msg = MsgBoxResult.Yes Then
             Call FileS()
-        ElseIf Msg = 2 Then
+        ElseIf Msg = MsgBoxResult.Cancel Then
             Exit Sub
         End If
         End
@@ -1574,8 +1574,8 @@ Error_00000007:
     End Sub
     Private Sub FileS()
         If filename = "" Then FileA() : Exit Sub
-        Msg = MsgBox("上書き保存しますか" & vbCrLf & filename, 33, "上書き保存の確認")
-        If Msg = 2 Then
+        Msg = MsgBox("上書き保存しますか" & vbCrLf & filename, MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "上書き保存の確認")
+        If Msg = MsgBoxResult.Cancel Then
             Exit Sub
         End If
         FileCopy(savefile, filename)
@@ -1745,7 +1745,7 @@ Error_00000007:
         End If
         DirName = filename & ".LIR"
 
-        Msg = MsgBox("ファイル名は" & DirName & "です", 0, "ファイル名の確認")
+        Msg = MsgBox("ファイル名は" & DirName & "です", MsgBoxStyle.OkOnly, "ファイル名の確認")
 
     End Sub
     Private Sub Fold()
@@ -1756,7 +1756,7 @@ Error_00000007:
             MsgBox("フォルダ名が入力されていません", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        Msg = MsgBox("フォルダ名は" & Folder & "です", 1, "フォルダ名の確認")
+        Msg = MsgBox("フォルダ名は" & Folder & "です", MsgBoxStyle.OkCancel, "フォルダ名の確認")
 
     End Sub
     Private Sub Save()

@@ -9,11 +9,11 @@ Public Class Form3
         FileOpen(filenum, savefile, OpenMode.Random)
 
         ' NEW3 = 999 marks this screen as not yet completed. Unless NEW2 is 9999 the basic data is
-        ' missing, so this form closes and Form2 opens instead. A Msg of 1 is the OK result.
+        ' missing, so this form closes and Form2 opens instead.
         If NEW3 = 999 Then
             If NEW2 <> 9999 Then
                 Msg = MsgBox("基本データが未入力です", MsgBoxStyle.OkOnly, "データ入力不足")
-                If Msg = 1 Then
+                If Msg = MsgBoxResult.Ok Then
                     FileClose(filenum)
                     Me.Close()
                     Me.DialogResult = DialogResult.OK

@@ -11,7 +11,7 @@ Public Class Form4
     Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If NEW4 = 999 And NEW2 <> 9999 Then
             Msg = MsgBox("基本データが未入力です", MsgBoxStyle.OkOnly, "データ入力不足")
-            If Msg = 1 Then
+            If Msg = MsgBoxResult.Ok Then
                 Me.Close()
                 Me.DialogResult = DialogResult.OK
                 Dim frm As New Form2

@@ -78,9 +78,9 @@ Partial Public Class Form5
         If NEW5 = 999 Then '							新規ではない場合
             If NEW2 = 9999 Then GoTo LOADED5
             Msg = MsgBox("基本データが未入力です", MsgBoxStyle.OkOnly, "データ入力不足")
-            ' With OkOnly the only possible answer is OK (1), so this branch always runs once the
+            ' With OkOnly the only possible answer is OK, so this branch always runs once the
             ' box is dismissed.
-            If Msg = 1 Then
+            If Msg = MsgBoxResult.Ok Then
                 FileClose(filenum)
                 ' DialogResult is set before Form2 opens modally. Exit Sub then leaves these
                 ' controls unfilled and the file unread.

@@ -12,9 +12,9 @@ Partial Public Class Form6
         ' goes straight to loading the saved values.
         If NEW6 = 999 And NEW2 <> 9999 Then
             Msg = MsgBox("基本データが未入力です", MsgBoxStyle.OkOnly, "データ入力不足")
-            ' With MsgBoxStyle.OkOnly the only result the box can return is OK, whose value is 1,
+            ' With MsgBoxStyle.OkOnly the only result the box can return is OK,
             ' so this branch runs once the user dismisses the message.
-            If Msg = 1 Then
+            If Msg = MsgBoxResult.Ok Then
                 FileClose(filenum)
                 ' When this form was opened with ShowDialog, setting DialogResult makes it close
                 ' once the handler returns. Form2 is opened modally first, so this form closes
