@@ -8,10 +8,8 @@ Public Class Form2
         FileGet(filenum, TITLE, 1)
         FileGet(filenum, ComName, 2)
 
-        i = 0 : j = 3
         For i = 0 To 2
-            j = i + 3
-            FileGet(filenum, D(i), j)
+            FileGet(filenum, D(i), i + 3)
         Next
         FileClose(filenum)
 
@@ -89,9 +87,7 @@ Public Class Form2
         FilePut(filenum, TITLE, 1)
         FilePut(filenum, ComName, 2)
         For i = 0 To 2
-            j = i + 3
-            FilePut(filenum, D(i), j)
-            D1 = D(i)
+            FilePut(filenum, D(i), i + 3)
         Next i
         FileClose(filenum)
 

@@ -388,13 +388,10 @@ Partial Public Class GOPRI
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
-        ' SelectedItem is Object, so Strings.Left converts it to text first.
-        Dim Str1 As Object
-        Str1 = ListBox1.SelectedItem
         ' Val reads leading digits from the first two characters of the item; text with no leading
         ' digit gives 0. The result must lie within the NumericUpDown range, or setting Value
         ' throws.
-        NumericUpDown1.Value = Val(Strings.Left(Str1, 2))
+        NumericUpDown1.Value = Val(Strings.Left(ListBox1.SelectedItem, 2))
         PageSet()
     End Sub
 

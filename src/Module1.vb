@@ -377,16 +377,14 @@ Module Module1
         ' 148 is five 4-byte integers (20 bytes) plus the 128-byte Ansi buffer. If the field size
         ' or character set changes, this value must change with it.
         osvi.dwOSVersionInfoSize = 148
-        Dim lRet As Short = GetVersionExA(osvi)
-        Dim sDetail As String = ""
+        GetVersionExA(osvi)
         ' Marshalling cuts the buffer at its first null character, so a system with no service
         ' pack yields an empty string here. VB Len also returns 0 for Nothing, so that case falls
         ' into the same branch.
         If VB.Len(osvi.szCSDVersion) = 0 Then
-            sDetail = "No Service Pack Installed"
-        Else : sDetail = osvi.szCSDVersion
+            getServicePack = "No Service Pack Installed"
+        Else : getServicePack = osvi.szCSDVersion
         End If
-        getServicePack = sDetail
     End Function
 
     Public Const GWL_HINSTANCE = (-6)
