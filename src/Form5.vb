@@ -1,7 +1,4 @@
-Imports Microsoft.Win32
 Imports VB = Microsoft.VisualBasic
-Imports System.Math
-Imports Microsoft.VisualBasic.FileIO
 Partial Public Class Form5
     Inherits System.Windows.Forms.Form
 
@@ -73,8 +70,8 @@ Partial Public Class Form5
     ''' </summary>
     Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' NEW5 = 999 marks an existing design. For a new design the check is skipped and loading
-        ' goes straight on.
+        ' NEW5 = 999 marks this screen as not yet entered; with the basic data entered (NEW2 = 9999)
+        ' loading goes straight on.
         If NEW5 = 999 Then '							新規ではない場合
             If NEW2 = 9999 Then GoTo LOADED5
             Msg = MsgBox("基本データが未入力です", MsgBoxStyle.OkOnly, "データ入力不足")

@@ -1,6 +1,3 @@
-Imports System
-Imports System.Drawing
-Imports System.Drawing.Printing
 
 Partial Public Class GOPRI
     Inherits System.Windows.Forms.Form

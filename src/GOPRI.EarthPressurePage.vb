@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 
 Partial Public Class GOPRI
     Inherits System.Windows.Forms.Form

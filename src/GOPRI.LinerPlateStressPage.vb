@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Drawing.Printing
 Partial Public Class GOPRI
 	Inherits System.Windows.Forms.Form
 	''' <summary>

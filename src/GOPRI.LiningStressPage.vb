@@ -1,7 +1,4 @@
-Imports System
 Imports System.Math
-Imports System.Drawing.Printing
-Imports Microsoft.Win32
 Partial Public Class GOPRI
     Inherits System.Windows.Forms.Form
 
