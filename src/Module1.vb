@@ -4,33 +4,16 @@ Imports VB = Microsoft.VisualBasic
 Imports System.Runtime.InteropServices
 Module Module1
 
-    ''' <summary>
-    ''' Every name in this list takes the trailing As Double, including the arrays. Bounds are
-    ''' inclusive upper indices, so D(46) holds 47 elements, 0 through 46.
-    ''' </summary>
     Public D(46), A, D1, D2, D3, GX, GX1, GY, FX1, FX2 As Double
     Public RCX1, RCX2, RCX3, RCX4, U1, U2, U3, C1, Q, Q11 As Double
     Public L(6, 2), QT1, QT2, Q29, Q33 As Double
     Public ST1, ST2, T1, T2, T3, TK, K1 As Double
-    ''' <summary>
-    ''' Two-dimensional bounds are also inclusive: DT(9, 9) is 10 by 10 and SX(5, 4) is 6 by 5.
-    ''' </summary>
     Public DT(9, 9), ER, FF, SI, S, SX(5, 4) As Double
     Public SVIEW(20), L11, R33, L22 As Double
-    ''' <summary>
-    ''' H and SL share the shape (9, 19), which is 10 rows by 20 columns, as does AIZ on the next
-    ''' line.
-    ''' </summary>
     Public LMAX, HS(20), H(9, 19), SL(9, 19) As Double
     Public DB(51), SN(10) As Double
     Public AIZ(9, 19), MN(9, 9), DOATU(10, 2) As Double
-    ''' <summary>
-    ''' R(1300) holds 1301 values, indices 0 through 1300.
-    ''' </summary>
     Public R(1300) As Double
-    ''' <summary>
-    ''' Module-level Booleans start as False until some procedure sets them.
-    ''' </summary>
     Public Q11_T, U_T, T_T, A_T, K_T, D_T, C_T As Boolean
     Public L11_T, L22_T, R33_T, Q_T As Boolean
     Public PONPCO, EIKYO As Double
@@ -319,9 +302,6 @@ Module Module1
     Public VIEWY(20) As Integer
     Public TABSET(20) As Integer
     Public TAB(80) As String
-    ''' <summary>
-    ''' B(1) holds exactly two elements, B(0) and B(1).
-    ''' </summary>
     Public B(1) As Integer
     Public TABLEX(30) As Integer
     Public T_(50) As Double
