@@ -43,11 +43,6 @@ Partial Public Class GOPRI
         FONTB = FontDialogB.Font
         FONTC = FontDialogC.Font
 
-        ' Made once; a new set on each page would leave the old fonts' handles open.
-        If FONTAP Is Nothing Then FONTAP = New System.Drawing.Font("MS UI Gothic", 11, System.Drawing.FontStyle.Regular)
-        If FONTSP Is Nothing Then FONTSP = New System.Drawing.Font("MS UI Gothic", 14, System.Drawing.FontStyle.Regular)
-        If FONTMP Is Nothing Then FONTMP = New System.Drawing.Font("MS UI Gothic", 9, System.Drawing.FontStyle.Regular)
-
         '******************************************************************************
 
         XXTOP = e.MarginBounds.Left - 20
